@@ -20,9 +20,9 @@ Public Class betfairapi
 
         ' set correct betfair url.
         If country = "AUS" Then
-            bfes.Url = "https://api-au.betfair.com/exchange/v5/BFExchangeService"
+            bfes.Url = My.Settings.BFAlerts_BFExchangeService_BFExchangeService_AUS
         Else
-            bfes.Url = "https://api.betfair.com/exchange/v5/BFExchangeService"
+            bfes.Url = My.Settings.BFAlerts_BFExchangeService_BFExchangeService
         End If
 
     End Sub

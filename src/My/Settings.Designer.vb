@@ -57,6 +57,16 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://api-au.betfair.com/exchange/v5/BFExchangeService")>  _
+        Public ReadOnly Property BFAlerts_BFExchangeService_BFExchangeService_AUS() As String
+            Get
+                Return CType(Me("BFAlerts_BFExchangeService_BFExchangeService_AUS"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
          Global.System.Configuration.DefaultSettingValueAttribute("https://api.betfair.com/global/v3/BFGlobalService")>  _
         Public ReadOnly Property BFAlerts_BFGlobalService_BFGlobalService() As String
             Get

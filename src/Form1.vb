@@ -15,7 +15,8 @@ Public Class Form1
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Hiding the tray icon first keeps it from lingering in the notification area after exit.
         minToTray.trayIcon.Visible = False
-        Application.Exit()
+        ' Application.Exit closes this form again under Mono, which would raise this event without end.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -503,7 +504,7 @@ Public Class Form1
         req.Method = "GET"
         ' Any error from the mail request is discarded, and the caller is not told.
         Try
-            req.GetResponse()
+            req.GetResponse().Close()
         Catch ex As Exception
 
         End Try

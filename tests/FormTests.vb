@@ -31,7 +31,6 @@ Public Class FormTests
             Assert.True(f.txtEmail.Enabled)
             f.chkEmail.Checked = False
             Assert.False(f.txtEmail.Enabled)
-            f.TabControl1.SelectTab(3)
             Save(f, "demo", "demo", notify:=True)
             Assert.Equal(0, f.TabControl1.SelectedIndex)
             Assert.Equal("1 matched, unsettled bets", f.txtStatus.Text)

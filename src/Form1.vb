@@ -21,6 +21,9 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' Under Mono, the tray's restore recreates the window and raises Load again: its work runs once.
+        If minToTray IsNot Nothing Then Exit Sub
+
         loading = True
 
         minToTray = New clsMinToTray(Me, "Betfair Alerts", Me.Icon)

@@ -70,6 +70,8 @@ Public Class clsMinToTray
   Public Sub ShowBalloons()
     For Each b As myballoon In Balloons
       trayIcon.ShowBalloonTip(5000, b.title, b.text, b.icon)
+      ' Under Mono the balloon is painted by this thread, so it paints before the wait.
+      Application.DoEvents()
       Threading.Thread.Sleep(5000)
     Next
     Balloons.Clear()

@@ -178,6 +178,8 @@ Public Class FormTests
             tray.trayMenu.MenuItems(0).PerformClick()
             Assert.True(f.Visible)
             Assert.Equal(FormWindowState.Normal, f.WindowState)
+            Application.DoEvents()
+            Assert.Equal(5, f.dgvBets.Columns.Count)
             tray.trayMenu.MenuItems(1).PerformClick()
             Application.DoEvents()
             Assert.True(f.IsDisposed)

@@ -69,8 +69,8 @@ Public Class Form1
             End If
         Next
 
-        ' An empty list makes this assignment throw, and the exception reaches the caller.
-        cboMarket.SelectedIndex = 0
+        ' An empty list leaves nothing chosen.
+        If cboMarket.Items.Count > 0 Then cboMarket.SelectedIndex = 0
 
     End Sub
 
@@ -130,8 +130,10 @@ Public Class Form1
 
     Private Sub Tick()
 
-        ' Disabled for the whole check so the next tick never re-enters a slow one. It is
-        ' re-enabled after the Try, so an exception does not stop monitoring.
+        ' Disabled for the whole check so the next tick never re-enters a slow one, and a Save
+        ' clicked while a check runs leaves that check to finish alone. It is re-enabled after the
+        ' Try, so an exception does not stop monitoring.
+        If Not Timer1.Enabled Then Exit Sub
         Timer1.Enabled = False
         Try
             If txtUsername.Text = "" Or txtPassword.Text = "" Then
@@ -142,13 +144,15 @@ Public Class Form1
                 Dim cs As New CheckStatus_Delegate(AddressOf CheckStatus)
                 ' Cleared before each check so only an error from this run is shown.
                 SetError("")
-                ' CheckStatus runs on a pool thread while this loop keeps the window responsive,
-                ' polling once a second. Nothing after the loop runs until it has finished.
+                ' CheckStatus runs on a pool thread while this loop keeps the window responsive.
+                ' Nothing after the loop runs until it has finished, and EndInvoke passes on its
+                ' exception.
                 Dim csr As IAsyncResult = cs.BeginInvoke(Nothing, Nothing)
                 While (csr.IsCompleted = False)
                     System.Windows.Forms.Application.DoEvents()
-                    System.Threading.Thread.Sleep(1000)
+                    System.Threading.Thread.Sleep(50)
                 End While
+                cs.EndInvoke(csr)
                 If LastError = "" Then
                     SetStatus(GetBetCount() & " matched, unsettled bets")
                     SetDetail()
@@ -696,9 +700,9 @@ Public Class Form1
             Timer2.Enabled = True
         Else
             ' When a run finishes, the market list is rebuilt and a new run starts on its first
-            ' entry.
+            ' entry, if there is one.
             RefreshMarkets()
-            StartSystem1()
+            If cboMarket.SelectedIndex <> -1 Then StartSystem1()
         End If
 
     End Sub

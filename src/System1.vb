@@ -14,8 +14,9 @@ Public Class System1
     Public market As BFExchangeService.Market
     Public stake As Double = 2
     Public startingprice As Double = 9
-    Public mybacks As Collection
-    Public mylays As Collection
+    ' Kept as files of their own by Persist: a Collection can't be serialized.
+    <XmlIgnore()> Public mybacks As Collection
+    <XmlIgnore()> Public mylays As Collection
     Public offset = 1
     Public path As String
     Public LastError As String
@@ -140,8 +141,7 @@ Public Class System1
     ''' p at 5.4, then steps back one tick to 5.3.
     ''' </summary>
     Public Function GetPrice(ByVal p As Double) As Double
-        ' Integer conversion rounds to nearest, so the starting point is not always below p.
-        Dim i As Integer = p
+        Dim i As Integer = Int(p)
         Dim t As Double
         If p >= 1 Then t = 0.01
         If p >= 2.02 Then t = 0.02
@@ -153,12 +153,14 @@ Public Class System1
         If p >= 32 Then t = 2
         If p >= 55 Then t = 5
         If p >= 110 Then t = 10
-        Dim rv As Double = i
+        ' Starts at the ladder's step at or below p: the whole number below it, less its
+        ' remainder by a tick of 1 or more.
+        Dim rv As Double = i - i Mod Math.Max(t, 1)
         Do Until rv > p
             rv += t
         Loop
         rv = rv - t
-        Return Format$(rv, "0.0")
+        Return Format$(rv, "0.00")
     End Function
 
     ''' <summary>
@@ -233,6 +235,10 @@ Public Class System1
         End If
     End Sub
 
+
+    ' XmlSerializer, which Serialize uses, needs a constructor without parameters.
+    Private Sub New()
+    End Sub
 
     Public Sub New(ByVal marketId As Long)
         Me.marketId = marketId

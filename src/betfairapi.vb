@@ -13,7 +13,7 @@ Public Class betfairapi
         Dim req As New BFGlobalService.LoginReq
         req.username = username
         req.password = password
-        req.productId = 82
+        req.productId = productid
 
         bfgs_loginresp = New BFGlobalService.LoginResp
         bfgs_loginresp = bfgs.login(req)
@@ -146,13 +146,13 @@ Public Class betfairapi
         Dim rv() As String, pv() As String, pg() As String
         Dim linectr As Integer
 
-        ' Each of the 31 slots gets an empty RunnerPrices, so slots past the last parsed runner
-        ' hold empty objects rather than Nothing.
-        oresp.marketPrices.runnerPrices = Array.CreateInstance(GetType(BFExchangeService.RunnerPrices), 31)
+        ' There are at least 31 slots, and one for each ":"-separated part. Each gets an empty
+        ' RunnerPrices, so slots past the last parsed runner hold empty objects rather than Nothing.
+        oresp.marketPrices.runnerPrices = Array.CreateInstance(GetType(BFExchangeService.RunnerPrices), Math.Max(31, Split(mp, ":").Length))
 
         linectr = 0
 
-        For n = 0 To 30
+        For n = 0 To oresp.marketPrices.runnerPrices.Length - 1
             oresp.marketPrices.runnerPrices(linectr) = New BFExchangeService.RunnerPrices
             linectr += 1
         Next
@@ -171,9 +171,9 @@ Public Class betfairapi
         ch = InStr(mp, ":")
         Dim mh As String = Left(mp, ch)
 
-        ' The search covers the whole string, not just the header. With no match, the 31 empty
-        ' runners are returned and no runner is parsed.
-        If InStr(mp, "ACTIVE") Then
+        ' The header's status field is read. Any other status returns the empty runners, and no
+        ' runner is parsed.
+        If InStr(mh, "~ACTIVE~") Then
             marketstat = "ACTIVE"
         Else
             marketstat = "INACTIVE"
@@ -262,7 +262,7 @@ Public Class betfairapi
         req.header = New BFExchangeService.APIRequestHeader
         req.header.sessionToken = bfgs_loginresp.header.sessionToken
 
-        req.bets = Array.CreateInstance(GetType(BFExchangeService.PlaceBets), selectionId.Length + 1)
+        req.bets = Array.CreateInstance(GetType(BFExchangeService.PlaceBets), selectionId.Length)
 
         Dim ctr As Integer = 0
         For Each s As Integer In selectionId

@@ -113,13 +113,13 @@ Partial Public Class StandInServer
         Return m
     End Function
 
-    ' The items of a request array, less nil or empty ones.
+    ' The items of a request array, nil or empty ones too: a bet with no market is an invalid market.
     Private Function Items(arr As XmlElement) As List(Of XmlElement)
         Dim list As New List(Of XmlElement)()
         If arr IsNot Nothing Then
             For Each c As XmlNode In arr.ChildNodes
                 Dim e = TryCast(c, XmlElement)
-                If e IsNot Nothing AndAlso Not IsNil(e) AndAlso ChildEl(e, Nothing) IsNot Nothing Then list.Add(e)
+                If e IsNot Nothing Then list.Add(e)
             Next
         End If
         Return list

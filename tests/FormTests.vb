@@ -86,6 +86,14 @@ Public Class FormTests
             Assert.Equal("Error - check username/password - retry in 60s", f.txtStatus.Text)
             Save(f, "demo", "demo")
             Assert.Equal("0 matched, unsettled bets", f.txtStatus.Text)
+            Dim exchange = BFAlerts.My.MySettings.Default("BFAlerts_BFExchangeService_BFExchangeService")
+            BFAlerts.My.MySettings.Default("BFAlerts_BFExchangeService_BFExchangeService") = "http://127.0.0.1:1/exchange"
+            Try
+                Check(f)
+            Finally
+                BFAlerts.My.MySettings.Default("BFAlerts_BFExchangeService_BFExchangeService") = exchange
+            End Try
+            Assert.Contains("Connection refused", f.txtStatus.Text)
         Finally
             Close(f)
         End Try

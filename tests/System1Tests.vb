@@ -42,6 +42,7 @@ Public Class System1Tests
             Dim s As New System1(2001)
             s.LoadData()
             Assert.Equal(3, s.mybacks.Count)
+            Assert.Contains("<marketId>2001</marketId>", s.Serialize())
 
             Dim d = Data()
             CType(d.SelectSingleNode("//market[@id='2001']"), XmlElement).SetAttribute("status", "CLOSED")
@@ -49,6 +50,15 @@ Public Class System1Tests
             d.Save(DataFile)
             WaitFor(Function() f.cboMarket.Items.Count = 1)
             Assert.Equal("2005", f.cboMarket.Text.Split("-"c)(0))
+
+            d = Data()
+            CType(d.SelectSingleNode("//market[@id='2005']"), XmlElement).SetAttribute("status", "CLOSED")
+            CType(d.SelectSingleNode("//market[@id='2005']"), XmlElement).SetAttribute("time", Clock(-90))
+            d.Save(DataFile)
+            WaitFor(Function() f.cboMarket.Items.Count = 0)
+            Application.DoEvents()
+            Assert.Empty(f.cboMarket.Items)
+            Assert.False(f.Timer2.Enabled)
         Finally
             f.Timer2.Enabled = False
             Close(f)
@@ -87,7 +97,8 @@ Public Class System1Tests
     Public Sub GetPriceStepsDownToTheLadder()
         Dim s As New System1(1)
         Assert.Equal(5.3, s.GetPrice(5.37))
-        Assert.Equal(1.2, s.GetPrice(1.234))
+        Assert.Equal(1.23, s.GetPrice(1.234))
+        Assert.Equal(5.6, s.GetPrice(5.65))
         Assert.Equal(15, s.GetPrice(15.3))
         Assert.Equal(32, s.GetPrice(33.7))
     End Sub
@@ -101,7 +112,9 @@ Public Class System1Tests
         Assert.Equal({47, 48}, mp.runnerPrices.Take(2).Select(Function(r) r.selectionId))
         Assert.Equal({2.5, 2.6}, {mp.runnerPrices(0).bestPricesToBack(0).price, mp.runnerPrices(0).bestPricesToLay(0).price})
         Assert.Equal({0.0, 0.0}, {mp.runnerPrices(1).bestPricesToBack(0).price, mp.runnerPrices(1).bestPricesToLay(0).price})
-        mp = api.ParseCompressedPrices("2001~GBP~CLOSED~0~1:47~x|2.5~y|2.6~z")
+        mp = api.ParseCompressedPrices("2001~GBP~ACTIVE~0~1" & String.Concat(Enumerable.Range(1, 32).Select(Function(i) ":" & i & "~0|2~1|3~1")))
+        Assert.Equal(32, mp.runnerPrices(31).selectionId)
+        mp = api.ParseCompressedPrices("2001~GBP~INACTIVE~0~1:47~x|2.5~y|2.6~z")
         Assert.Equal("INACTIVE", api.marketstat)
         Assert.Null(mp.runnerPrices(0).bestPricesToBack)
     End Sub

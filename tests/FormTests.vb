@@ -1,7 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Jobs 1 to 7: Form1 shown, its controls filled and Save Settings clicked, against the stand-in.
+''' Form1 shown, its controls filled and Save Settings clicked, against the stand-in.
 ''' </summary>
 Public Class FormTests
 

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Jobs 8 and 9: the market list, System 1 and betfairapi's other calls against the stand-in, and the
-''' rules they rest on.
+''' The market list, System 1 and betfairapi's other calls against the stand-in, and the rules they
+''' rest on.
 ''' </summary>
 Public Class System1Tests
 

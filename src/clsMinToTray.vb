@@ -2,7 +2,7 @@ Public Class clsMinToTray
   Public WithEvents trayMenu As New ContextMenu
   Public restoreWindowState As FormWindowState = FormWindowState.Normal
   Public WithEvents trayIcon As New NotifyIcon
-  Dim WithEvents mainForm As New Form
+  Dim WithEvents mainForm As Form
   Public visible As Boolean = True
   Public Balloons As New Collection
   Sub New(theForm As Form, Optional iconText As String = "", Optional icon As Icon = Nothing)
@@ -13,7 +13,7 @@ Public Class clsMinToTray
     trayMenu.MenuItems.Add("Restore", New EventHandler(AddressOf restore))
     trayMenu.MenuItems.Add("Close", New EventHandler(AddressOf close))
     'add the tray event handler
-    AddHandler mainForm.SizeChanged, AddressOf execute
+    AddHandler mainForm.SizeChanged, AddressOf minimiseToTray
     AddHandler trayIcon.DoubleClick, AddressOf restore
     'build the notifyicon object
     With trayIcon
@@ -46,7 +46,7 @@ Public Class clsMinToTray
     mainForm.Close()
   End Sub
 
-  Private Sub execute(sender As Object, e As EventArgs)
+  Private Sub minimiseToTray(sender As Object, e As EventArgs)
     ' The flag stops a second hide while the window is already in the tray.
     If (visible = True) Then
       visible = False

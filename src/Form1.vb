@@ -64,7 +64,7 @@ Public Class Form1
                 If InStr(m.marketName, "(FC)") = 0 And InStr(m.marketName, "(AUS)") = 0 Then
                     ' Items read "id-time-name". StartSystem1 takes the id from the text before
                     ' the first hyphen, and GetTime shows the start one hour later.
-                    cboMarket.Items.Add(CStr(m.marketId) & "-" & CStr(GetTime(m.startTime)) & "-" & CStr(m.marketName))
+                    cboMarket.Items.Add(CStr(m.marketId) & "-" & CStr(GetTime(m.startTime)) & "-" & m.marketName)
                 End If
             End If
         Next
@@ -276,7 +276,6 @@ Public Class Form1
     End Sub
 
     Private Sub MoveFile(ByVal oldpath As String, ByVal newpath As String)
-        Dim fi As FileInfo = New FileInfo(oldpath)
         File.Move(oldpath, newpath)
         File.Delete(oldpath)
     End Sub
@@ -338,9 +337,8 @@ Public Class Form1
         Dim xr As New Xml.XmlTextReader(sr)
         ' No DTD or external resource is fetched while the stored XML is read.
         xr.XmlResolver = Nothing
-        Dim x As New mybet
-        Dim ser As New Xml.Serialization.XmlSerializer(x.GetType)
-        x = ser.Deserialize(xr)
+        Dim ser As New Xml.Serialization.XmlSerializer(GetType(mybet))
+        Dim x As mybet = ser.Deserialize(xr)
         sr.Close()
         xr.Close()
         Return x
@@ -360,9 +358,8 @@ Public Class Form1
         Dim sr As New StringReader(s)
         Dim xr As New Xml.XmlTextReader(sr)
         xr.XmlResolver = Nothing
-        Dim x As New myalert
-        Dim ser As New Xml.Serialization.XmlSerializer(x.GetType)
-        x = ser.Deserialize(xr)
+        Dim ser As New Xml.Serialization.XmlSerializer(GetType(myalert))
+        Dim x As myalert = ser.Deserialize(xr)
         sr.Close()
         xr.Close()
         Return x
@@ -520,8 +517,6 @@ Public Class Form1
 
     Private Sub UpdateUnmatchedBets(ByVal bets() As BFExchangeService.Bet)
 
-        Dim b As New mybet
-
         For Each Bet As BFExchangeService.Bet In bets
             UpdateUnmatchedBet(Bet)
             Application.DoEvents()
@@ -568,8 +563,6 @@ Public Class Form1
 
     Private Sub UpdateBets(ByVal bets() As BFExchangeService.Bet)
 
-        Dim b As New mybet
-
         For Each Bet As BFExchangeService.Bet In bets
             UpdateBet(Bet)
             Application.DoEvents()
@@ -579,7 +572,7 @@ Public Class Form1
 
     Private Sub UpdateBet(ByVal bet As BFExchangeService.Bet)
 
-        Dim b As New mybet
+        Dim b As mybet
 
         ' A known bet keeps its record: the previous newbet becomes oldbet and the fresh bet
         ' becomes newbet.
@@ -649,14 +642,11 @@ Public Class Form1
     End Sub
 
     Public Function GetNow() As Date
-        Dim d As Date
-        d = DateAdd(DateInterval.Hour, -1, Now())
-        Return d
+        Return DateAdd(DateInterval.Hour, -1, Now())
     End Function
 
     Public Function GetTime(ByVal n As Date) As Date
-        n = DateAdd(DateInterval.Hour, 1, n)
-        Return n
+        Return DateAdd(DateInterval.Hour, 1, n)
     End Function
 
     Private Sub cmdSystem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSystem1.Click

@@ -8,7 +8,6 @@ Public MustInherit Class Record
         Dim xs As System.Xml.Serialization.XmlSerializer
         sw = New System.IO.StringWriter(New System.Text.StringBuilder())
         xs = New System.Xml.Serialization.XmlSerializer(Me.GetType())
-        Serialize = ""
         xs.Serialize(sw, Me)
         Serialize = sw.ToString.Replace("xmlns:xsd=""http://www.w3.org/2001/XMLSchema""", "")
         Serialize = Serialize.Replace("xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance""", "")

@@ -204,11 +204,10 @@ Public Class System1
         Dim xtr As New System.Xml.XmlTextReader(sr)
         ' A file holding a DTD throws instead of being processed.
         xtr.DtdProcessing = DtdProcessing.Prohibit
-        DeSerializeBet = New mybet2
         Dim xser As System.Xml.Serialization.XmlSerializer = _
-        New System.Xml.Serialization.XmlSerializer(DeSerializeBet.GetType)
-        'deserilize from the xtr 
-        DeSerializeBet = CType(xser.Deserialize(xtr), mybet2)
+        New System.Xml.Serialization.XmlSerializer(GetType(mybet2))
+        'deserialize from the xtr
+        DeSerializeBet = xser.Deserialize(xtr)
         'close the reader
         sr.Close()
         xtr.Close()
@@ -255,7 +254,6 @@ Public Class System1
         Dim xs As System.Xml.Serialization.XmlSerializer
         sw = New System.IO.StringWriter(New System.Text.StringBuilder())
         xs = New System.Xml.Serialization.XmlSerializer(Me.GetType())
-        Serialize = ""
         xs.Serialize(sw, Me)
         Serialize = sw.ToString.Replace("xmlns:xsd=""http://www.w3.org/2001/XMLSchema""", "")
         Serialize = Serialize.Replace("xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance""", "")

@@ -15,7 +15,6 @@ Public Class betfairapi
         req.password = password
         req.productId = productid
 
-        bfgs_loginresp = New BFGlobalService.LoginResp
         bfgs_loginresp = bfgs.login(req)
 
         ' set correct betfair url.
@@ -33,7 +32,7 @@ Public Class betfairapi
     ''' </summary>
     Function GetEventParentIDByName(ByVal name As String) As Integer
         Dim req As New BFGlobalService.GetEventTypesReq
-        Dim res As New BFGlobalService.GetEventTypesResp
+        Dim res As BFGlobalService.GetEventTypesResp
         req.header = New BFGlobalService.APIRequestHeader
         req.header.sessionToken = bfgs_loginresp.header.sessionToken
         res = bfgs.getActiveEventTypes(req)
@@ -49,7 +48,7 @@ Public Class betfairapi
     Public Function GetEvents(ByVal eventParentId As Integer) As BFGlobalService.GetEventsResp
 
         Dim req As New BFGlobalService.GetEventsReq
-        Dim resp As New BFGlobalService.GetEventsResp
+        Dim resp As BFGlobalService.GetEventsResp
 
         req.header = New BFGlobalService.APIRequestHeader
         req.header.sessionToken = bfgs_loginresp.header.sessionToken
@@ -64,7 +63,7 @@ Public Class betfairapi
         Dim eventParentID As Integer
         eventParentID = GetEventParentIDByName(name)
 
-        Dim resp As New BFGlobalService.GetEventsResp
+        Dim resp As BFGlobalService.GetEventsResp
         resp = GetEvents(eventParentID)
         Return resp
     End Function
@@ -72,7 +71,7 @@ Public Class betfairapi
     Function GetMarket(ByVal marketid As Integer) As BFExchangeService.GetMarketResp
 
         Dim req As New BFExchangeService.GetMarketReq
-        Dim resp As New BFExchangeService.GetMarketResp
+        Dim resp As BFExchangeService.GetMarketResp
 
         req.header = New BFExchangeService.APIRequestHeader
         req.header.sessionToken = bfgs_loginresp.header.sessionToken
@@ -90,7 +89,7 @@ Public Class betfairapi
 
     Function GetMarketPrices(ByVal market As BFGlobalService.MarketSummary) As BFExchangeService.MarketPrices 'uncompressed prices
         Dim req As New BFExchangeService.GetMarketPricesReq
-        Dim resp As New BFExchangeService.GetMarketPricesResp
+        Dim resp As BFExchangeService.GetMarketPricesResp
 
         req.header = New BFExchangeService.APIRequestHeader
         req.header.sessionToken = bfgs_loginresp.header.sessionToken
@@ -111,7 +110,7 @@ Public Class betfairapi
 
     Function GetMarketPricesCompressed(ByVal market As BFGlobalService.MarketSummary) As BFExchangeService.MarketPrices
         Dim req As New BFExchangeService.GetMarketPricesCompressedReq
-        Dim resp As New BFExchangeService.GetMarketPricesCompressedResp
+        Dim resp As BFExchangeService.GetMarketPricesCompressedResp
         req.header = New BFExchangeService.APIRequestHeader
         req.header.sessionToken = bfgs_loginresp.header.sessionToken
         req.marketId = market.marketId
@@ -153,8 +152,7 @@ Public Class betfairapi
         linectr = 0
 
         For n = 0 To oresp.marketPrices.runnerPrices.Length - 1
-            oresp.marketPrices.runnerPrices(linectr) = New BFExchangeService.RunnerPrices
-            linectr += 1
+            oresp.marketPrices.runnerPrices(n) = New BFExchangeService.RunnerPrices
         Next
 
         linectr = 0
@@ -231,7 +229,7 @@ Public Class betfairapi
 
     Public Function PlaceBet(ByVal marketid As Integer, ByVal stake As Double, ByVal price As Double, ByVal betType As BFExchangeService.BetTypeEnum, ByVal selectionId As Integer) As BFExchangeService.PlaceBetsResp
         Dim req As New BFExchangeService.PlaceBetsReq
-        Dim resp As New BFExchangeService.PlaceBetsResp
+        Dim resp As BFExchangeService.PlaceBetsResp
 
         req.header = New BFExchangeService.APIRequestHeader
         req.header.sessionToken = bfgs_loginresp.header.sessionToken
@@ -257,7 +255,7 @@ Public Class betfairapi
     ''' </summary>
     Public Function PlaceBets(ByVal marketid As Integer, ByVal stake As Double, ByVal price As Double, ByVal selectionId() As Integer) As BFExchangeService.PlaceBetsResp
         Dim req As New BFExchangeService.PlaceBetsReq
-        Dim resp As New BFExchangeService.PlaceBetsResp
+        Dim resp As BFExchangeService.PlaceBetsResp
 
         req.header = New BFExchangeService.APIRequestHeader
         req.header.sessionToken = bfgs_loginresp.header.sessionToken
@@ -297,7 +295,7 @@ Public Class betfairapi
         req.sortBetsBy = BFExchangeService.BetsOrderByEnum.PLACED_DATE
         req.marketTypesIncluded = Array.CreateInstance(GetType(Nullable(Of BFExchangeService.MarketTypeEnum)), 1)
 
-        Dim resp As New BFExchangeService.GetBetHistoryResp
+        Dim resp As BFExchangeService.GetBetHistoryResp
         resp = bfes.getBetHistory(req)
         ' A throttled call waits 30 seconds on the calling thread and retries once.
         If resp.header.errorCode = BFExchangeService.APIErrorEnum.EXCEEDED_THROTTLE Then
@@ -310,7 +308,7 @@ Public Class betfairapi
 
     Public Function GetBetLite(ByVal betId As Long) As BFExchangeService.GetBetLiteResp
         Dim req As New BFExchangeService.GetBetLiteReq
-        Dim resp As New BFExchangeService.GetBetLiteResp
+        Dim resp As BFExchangeService.GetBetLiteResp
 
         req.header = New BFExchangeService.APIRequestHeader
         req.header.sessionToken = bfgs_loginresp.header.sessionToken
@@ -321,7 +319,7 @@ Public Class betfairapi
 
     Public Function GetBet(ByVal betId As Long) As BFExchangeService.GetBetResp
         Dim req As New BFExchangeService.GetBetReq
-        Dim resp As New BFExchangeService.GetBetResp
+        Dim resp As BFExchangeService.GetBetResp
 
         req.header = New BFExchangeService.APIRequestHeader
         req.header.sessionToken = bfgs_loginresp.header.sessionToken

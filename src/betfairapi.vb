@@ -149,8 +149,6 @@ Public Class betfairapi
         ' RunnerPrices, so slots past the last parsed runner hold empty objects rather than Nothing.
         oresp.marketPrices.runnerPrices = Array.CreateInstance(GetType(BFExchangeService.RunnerPrices), Math.Max(31, Split(mp, ":").Length))
 
-        linectr = 0
-
         For n = 0 To oresp.marketPrices.runnerPrices.Length - 1
             oresp.marketPrices.runnerPrices(n) = New BFExchangeService.RunnerPrices
         Next
